@@ -1,0 +1,427 @@
+Option Explicit On
+
+
+Public Class VerbeIrregulier
+    Private preteritS As String
+    Private radical As String
+    Private derniereL As String
+    Private derniereL2 As String
+    Private plus As Integer
+    ''' <summary>
+    ''' The dots and spaces pad each pronoun so the verb forms start near the same column. The final
+    ''' space separates pronoun and verb.
+    ''' </summary>
+    Private pronom() As String = {"I................ ", "you........... ", "he, she, it. ", "we............ ", "you........... ", "they.......... "}
+
+    Private Sub present_Click(sender As Object, e As System.EventArgs) Handles present.Click
+        Dim ajout(5) As String
+        Dim i As Integer
+        Dim START As Integer
+        Dim s1 As String
+        ' This replaces ajout with a seven-entry array. Index 6, "es", is used only for the third
+        ' person of verbs ending in "o".
+        ajout = {"", "", "s", "", "", "", "es"}
+        s1 = ""
+        For i = 0 To 5
+            If i = 2 And derniereL = "o" Then ' he, she, it
+                s1 = s1 & pronom(i) & infinitif.Text & ajout(6) & vbCrLf
+            Else
+                s1 = s1 & pronom(i) & infinitif.Text & ajout(i) & vbCrLf
+            End If
+        Next
+        Conjugaison.Text = s1
+        START = 1
+        i = 1
+        While START <> 0
+            ' RichTextBox.Text keeps each line break as a single LF, so the character just before
+            ' an LF is the last letter of that line. A CR there would shift these offsets by one.
+            START = InStr(START + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
+            If START = 0 Then Exit While
+            ' Only the third line, "he, she, it", gets its ending coloured: one letter for "s",
+            ' two for "es". With the LF at position 40, the "s" is at index 38, which is START -
+            ' 2.
+            If i = 3 Then
+                If derniereL = "o" Then
+                    Conjugaison.Select(START - 3, 2)
+                    Conjugaison.SelectionColor = Color.Red
+                Else
+                    Conjugaison.Select(START - 2, 1)
+                    Conjugaison.SelectionColor = Color.Red
+                End If
+            End If
+            i += 1
+        End While
+    End Sub
+
+    Private Sub preterit_Click(sender As Object, e As System.EventArgs) Handles preterit.Click
+        Dim Longueur As Integer
+        Dim i, j As Integer
+        Dim s1 As String
+        s1 = ""
+        For i = 0 To 5
+            s1 = s1 & pronom(i) & preteritS & vbCrLf
+        Next
+        Conjugaison.Text = s1
+        Longueur = preteritS.Length
+        For j = 0 To 5
+            ' i is 6 when the For loop ends, so the first search starts at position 7, before any
+            ' verb form. Each later search begins one past the previous match, so the six matches
+            ' follow line order.
+            i = InStr(i + 1, Conjugaison.Text, preteritS, vbBinaryCompare)
+            Conjugaison.Select(i - 1, Longueur)
+            Conjugaison.SelectionColor = Color.Red
+        Next
+    End Sub
+
+    Private Sub PresentContinu_Click(sender As Object, e As System.EventArgs) Handles PresentContinu.Click
+        Dim aux(5) As String
+        Dim i As Integer
+        Dim longueur, START As Integer
+        Dim s1 As String
+        ' The spaces after "is" belong to the searched string, so the blue colouring covers them
+        ' too.
+        aux = {"am ", "are ", "is    ", "are ", "are ", "are "}
+        s1 = ""
+        For i = 0 To 5
+            s1 = s1 & pronom(i) & aux(i) & participe1.Text & vbCrLf
+        Next
+        Conjugaison.Text = s1
+        START = 1
+        For i = 0 To 5
+            ' Each search starts just past the previous match, so repeated auxiliaries such as
+            ' "are " are found one per line, in order.
+            START = InStr(START + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
+            longueur = aux(i).Length
+            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.SelectionColor = Color.Blue
+        Next
+        START = 1
+        While START <> 0
+            START = InStr(START + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
+            If START = 0 Then Exit While
+            ' START is the 1-based position of the LF, so START - (4 + plus) is the first letter
+            ' of "ing", or of the doubled letter when plus is 1. With "sitting" and START = 50,
+            ' this gives Select(45, 4), which colours "ting".
+            Conjugaison.Select(START - (4 + plus), 3 + plus)
+            Conjugaison.SelectionColor = Color.Blue
+        End While
+    End Sub
+
+    Private Sub PreteritContinu_Click(sender As Object, e As System.EventArgs) Handles PreteritContinu.Click
+        Dim aux(5) As String
+        Dim i As Integer
+        Dim longueur, START As Integer
+        Dim s1 As String
+        aux = {"was  ", "were ", "was  ", "were ", "were ", "were "}
+        s1 = ""
+        For i = 0 To 5
+            s1 = s1 & pronom(i) & aux(i) & participe1.Text & vbCrLf
+        Next
+        Conjugaison.Text = s1
+        START = 1
+        For i = 0 To 5
+            START = InStr(START + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
+            longueur = aux(i).Length
+            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.SelectionColor = Color.Blue
+        Next
+        START = 1
+        While START <> 0
+            START = InStr(START + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
+            If START = 0 Then Exit While
+            Conjugaison.Select(START - (4 + plus), 3 + plus)
+            Conjugaison.SelectionColor = Color.Blue
+        End While
+    End Sub
+
+    Private Sub presentPerfect_Click(sender As Object, e As System.EventArgs) Handles presentPerfect.Click
+        Dim aux(5) As String
+        Dim i As Integer
+        Dim longueur, START As Integer
+        Dim s1 As String
+        aux = {"have ", "have ", "has   ", "have ", "have ", "have "}
+        s1 = ""
+        For i = 0 To 5
+            s1 = s1 & pronom(i) & aux(i) & participe2.Text & vbCrLf
+        Next
+        Conjugaison.Text = s1
+        START = 1
+        For i = 0 To 5
+            START = InStr(START + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
+            longueur = aux(i).Length
+            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.SelectionColor = Color.Blue
+        Next
+        START = 1
+        For i = 0 To 5
+            ' The participle search restarts from the top, after the auxiliary pass. Each match
+            ' starts past the previous one.
+            START = InStr(START + 1, Conjugaison.Text, participe2.Text, vbBinaryCompare)
+            longueur = participe2.Text.Length
+            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.SelectionColor = Color.Purple
+        Next
+
+    End Sub
+
+    Private Sub PresentPerfectContinu_Click(sender As Object, e As System.EventArgs) Handles PresentPerfectContinu.Click
+        Dim aux(5) As String
+        Dim i As Integer
+        Dim longueur, START As Integer
+        Dim s1 As String
+        aux = {"have ", "have ", "has   ", "have ", "have ", "have "}
+        s1 = ""
+        For i = 0 To 5
+            s1 = s1 & pronom(i) & aux(i) & "been " & participe1.Text & vbCrLf
+        Next
+        Conjugaison.Text = s1
+        START = 1
+        For i = 0 To 5
+            START = InStr(START + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
+            longueur = aux(i).Length
+            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.SelectionColor = Color.Blue
+        Next
+        START = 1
+        While START <> 0
+            START = InStr(START + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
+            If START = 0 Then Exit While
+            ' This colours the same ending width as in PresentContinu_Click and depends on plus
+            ' from VerbeIrregulier_Activated.
+            Conjugaison.Select(START - (4 + plus), 3 + plus)
+            Conjugaison.SelectionColor = Color.Blue
+        End While
+    End Sub
+
+    ''' <summary>
+    ''' This runs each time the form is activated, not only on first display. It hides the verb list
+    ''' and fills the labels from Aconjuguer, mesVerbes and LaTraduction.
+    ''' </summary>
+    Private Sub VerbeIrregulier_Activated(sender As Object, e As System.EventArgs) Handles MyBase.Activated
+        ListeVerbesIrreguliers.Hide()
+        ' These lookups use Aconjuguer before its trailing "*" is removed, so the key passed to
+        ' mesVerbes keeps the star. Moving them below the strip would change the key.
+        participe2.Text = mesVerbes(Aconjuguer)(1)
+        preteritS = mesVerbes(Aconjuguer)(0)
+        derniereL = Aconjuguer.Substring(Len(Aconjuguer) - 1, 1)
+        If derniereL = "*" Then ' choisir le verbe auxiliaire
+            Aconjuguer = Aconjuguer.Substring(0, Len(Aconjuguer) - 1)
+            derniereL = Aconjuguer.Substring(Len(Aconjuguer) - 1, 1)
+        End If
+        infinitif.Text = Aconjuguer
+        ' Aconjuguer needs at least two characters once the star is removed, or Substring throws.
+        derniereL2 = Aconjuguer.Substring(Len(Aconjuguer) - 2, 2)
+        plus = 0
+        If derniereL = "e" Then
+            radical = Aconjuguer.Substring(0, Len(Aconjuguer) - 1)
+            participe1.Text = radical & "ing"
+        Else
+            ' These endings double the last letter, e.g. get gives getting. Setting plus to 1
+            ' widens the coloured ending in the continuous tenses from "ing" to four letters.
+            If derniereL2 = "et" Or derniereL2 = "in" Or derniereL2 = "ut" Or derniereL2 = "id" Then
+                participe1.Text = infinitif.Text & derniereL & "ing"
+                plus = 1
+            Else
+                participe1.Text = infinitif.Text & "ing"
+            End If
+        End If
+        traduction.Text = LaTraduction
+    End Sub
+
+    Private Sub Button1_Click_1(sender As Object, e As System.EventArgs) Handles Button1.Click
+        Conditionnelirreguliers.Close()
+        ' Me.Close raises FormClosing, which again closes the conditional form and shows the next
+        ' form.
+        Me.Close()
+        If verbe_auxiliaire Then
+            Conjugaisons.Show()
+        Else
+            ListeVerbesIrreguliers.Show()
+        End If
+    End Sub
+
+    Private Sub pluperfect_Click(sender As Object, e As System.EventArgs) Handles pluperfect.Click
+        Dim aux(5) As String
+        Dim i As Integer
+        Dim longueur, START As Integer
+        Dim s1 As String
+        aux = {"had ", "had ", "had ", "had ", "had ", "had "}
+        s1 = ""
+        For i = 0 To 5
+            s1 = s1 & pronom(i) & aux(i) & participe2.Text & vbCrLf
+        Next
+        Conjugaison.Text = s1
+        START = 1
+        For i = 0 To 5
+            START = InStr(START + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
+            longueur = aux(i).Length
+            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.SelectionColor = Color.Blue
+        Next
+        START = 1
+        For i = 0 To 5
+            START = InStr(START + 1, Conjugaison.Text, participe2.Text, vbBinaryCompare)
+            longueur = participe2.Text.Length
+            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.SelectionColor = Color.Purple
+        Next
+    End Sub
+
+    Private Sub PluperfectContinu_Click(sender As Object, e As System.EventArgs) Handles PluperfectContinu.Click
+        Dim aux(5) As String
+        Dim i As Integer
+        Dim longueur, START As Integer
+        Dim s1 As String
+        aux = {"had ", "had ", "had ", "had ", "had ", "had "}
+        s1 = ""
+        For i = 0 To 5
+            s1 = s1 & pronom(i) & aux(i) & "been " & participe1.Text & vbCrLf
+        Next
+        Conjugaison.Text = s1
+        START = 1
+        For i = 0 To 5
+            START = InStr(START + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
+            longueur = aux(i).Length
+            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.SelectionColor = Color.Blue
+        Next
+        START = 1
+        While START <> 0
+            START = InStr(START + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
+            If START = 0 Then Exit While
+            Conjugaison.Select(START - (4 + plus), 3 + plus)
+            Conjugaison.SelectionColor = Color.Blue
+        End While
+    End Sub
+
+    Private Sub futur_Click(sender As Object, e As System.EventArgs) Handles futur.Click
+        Dim aux(5) As String
+        Dim i As Integer
+        Dim longueur, START As Integer
+        Dim s1 As String
+        aux = {"will ", "will ", "will ", "will ", "will ", "will "}
+        s1 = ""
+        For i = 0 To 5
+            s1 = s1 & pronom(i) & aux(i) & infinitif.Text & vbCrLf
+        Next
+        Conjugaison.Text = s1
+        START = 1
+        For i = 0 To 5
+            START = InStr(START + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
+            longueur = aux(i).Length
+            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.SelectionColor = Color.Blue
+        Next
+    End Sub
+
+    Private Sub FuturContinu_Click(sender As Object, e As System.EventArgs) Handles FuturContinu.Click
+        Dim aux(5) As String
+        Dim i As Integer
+        Dim longueur, START As Integer
+        Dim s1 As String
+        aux = {"will ", "will ", "will ", "will ", "will ", "will "}
+        s1 = ""
+        For i = 0 To 5
+            s1 = s1 & pronom(i) & aux(i) & "be " & participe1.Text & vbCrLf
+        Next
+        Conjugaison.Text = s1
+        START = 1
+        For i = 0 To 5
+            START = InStr(START + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
+            longueur = aux(i).Length
+            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.SelectionColor = Color.Blue
+        Next
+        START = 1
+        While START <> 0
+            START = InStr(START + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
+            If START = 0 Then Exit While
+            Conjugaison.Select(START - (4 + plus), 3 + plus)
+            Conjugaison.SelectionColor = Color.Blue
+        End While
+
+    End Sub
+
+    Private Sub futurAnterieur_Click(sender As Object, e As System.EventArgs) Handles futurAnterieur.Click
+        Dim aux(5) As String
+        Dim i As Integer
+        Dim longueur, START As Integer
+        Dim s1 As String
+        aux = {"will ", "will ", "will ", "will ", "will ", "will "}
+        s1 = ""
+        For i = 0 To 5
+            s1 = s1 & pronom(i) & aux(i) & "have " & participe2.Text & vbCrLf
+        Next
+        Conjugaison.Text = s1
+        START = 1
+        For i = 0 To 5
+            START = InStr(START + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
+            longueur = aux(i).Length
+            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.SelectionColor = Color.Blue
+        Next
+        START = 1
+        For i = 0 To 5
+            START = InStr(START + 1, Conjugaison.Text, participe2.Text, vbBinaryCompare)
+            longueur = participe2.Text.Length
+            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.SelectionColor = Color.Blue
+        Next
+
+
+    End Sub
+
+    Private Sub FuturAnterieurContinu_Click(sender As Object, e As System.EventArgs) Handles FuturAnterieurContinu.Click
+        Dim aux(5) As String
+        Dim i As Integer
+        Dim longueur, START As Integer
+        Dim s1 As String
+        aux = {"will ", "will ", "will ", "will ", "will ", "will "}
+        s1 = ""
+        For i = 0 To 5
+            s1 = s1 & pronom(i) & aux(i) & "have been " & participe1.Text & vbCrLf
+        Next
+        Conjugaison.Text = s1
+        START = 1
+        For i = 0 To 5
+            START = InStr(START + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
+            longueur = aux(i).Length
+            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.SelectionColor = Color.Blue
+        Next
+        START = 1
+        While START <> 0
+            START = InStr(START + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
+            If START = 0 Then Exit While
+            Conjugaison.Select(START - (4 + plus), 3 + plus)
+            Conjugaison.SelectionColor = Color.Blue
+        End While
+    End Sub
+
+    Private Sub BtnSubjonctif_Click(sender As Object, e As System.EventArgs) Handles BtnSubjonctif.Click
+        Conditionnelirreguliers.infinitif.Text = infinitif.Text
+        Conditionnelirreguliers.participe1.Text = participe1.Text
+        Conditionnelirreguliers.participe2.Text = participe2.Text
+        Conditionnelirreguliers.traduction.Text = traduction.Text
+        ' plus is converted implicitly to text here. The conditional form gets the same
+        ' participles, translation and ending width as this form.
+        Conditionnelirreguliers.monPlus.Text = plus
+        Conditionnelirreguliers.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Closing from the window's close box also passes here. The form returns to Conjugaisons when
+    ''' verbe_auxiliaire is set, and to the verb list otherwise.
+    ''' </summary>
+    Private Sub VerbeIrregulier_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Conditionnelirreguliers.Close()
+        If verbe_auxiliaire Then
+            Conjugaisons.Show()
+        Else
+            ListeVerbesIrreguliers.Show()
+        End If
+    End Sub
+
+
+
+End Class
