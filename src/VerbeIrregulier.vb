@@ -218,7 +218,7 @@ Public Class VerbeIrregulier
         Else
             ' These endings double the last letter, e.g. get gives getting. Setting plus to 1
             ' widens the coloured ending in the continuous tenses from "ing" to four letters.
-            If derniereL2 = "et" Or derniereL2 = "in" Or derniereL2 = "ut" Or derniereL2 = "id" Then
+            If derniereL2 = "et" Or derniereL2 = "in" Or derniereL2 = "ut" Or derniereL2 = "id" Or derniereL2 = "it" Or derniereL2 = "un" Or derniereL2 = "im" Or derniereL2 = "ig" Then
                 participe1.Text = infinitif.Text & derniereL & "ing"
                 plus = 1
             Else
