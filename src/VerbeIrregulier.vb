@@ -194,10 +194,11 @@ Public Class VerbeIrregulier
     End Sub
 
     ''' <summary>
-    ''' This runs each time the form is activated, not only on first display. It hides the verb list
-    ''' and fills the labels from Aconjuguer, mesVerbes and LaTraduction.
+    ''' This runs once per verb, when the form is loaded: every path closes the form before another
+    ''' verb is chosen. It hides the verb list and fills the labels from Aconjuguer, mesVerbes and
+    ''' LaTraduction.
     ''' </summary>
-    Private Sub VerbeIrregulier_Activated(sender As Object, e As System.EventArgs) Handles MyBase.Activated
+    Private Sub VerbeIrregulier_Activated(sender As Object, e As System.EventArgs) Handles MyBase.Load
         ListeVerbesIrreguliers.Hide()
         ' These lookups use Aconjuguer before its trailing "*" is removed, so the key passed to
         ' mesVerbes keeps the star. Moving them below the strip would change the key.

@@ -264,10 +264,10 @@ Public Class VerbeRegulier
     End Sub
 
     ''' <summary>
-    ''' Runs every time the form is activated, not just once, so every derived value is recomputed
-    ''' from Regulier.AconjuguerG1 here.
+    ''' Runs once per verb, when the form is loaded, since the "*" rule below strips the star from
+    ''' Regulier.AconjuguerG1. Every path closes the form before another verb is chosen.
     ''' </summary>
-    Private Sub VerbeRegulier_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+    Private Sub VerbeRegulier_Activated(sender As Object, e As EventArgs) Handles Me.Load
         ListeVerbesReguliers.Hide()
 
         infinitif.Text = Regulier.AconjuguerG1
