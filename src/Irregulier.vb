@@ -151,7 +151,7 @@ Module Irregulier
         mesVerbes.Add("hurt", New List(Of String) From {"hurt", "hurt"})
         mesVerbes.Add("keep", New List(Of String) From {"kept", "kept"})
         mesVerbes.Add("kneel", New List(Of String) From {"knelt", "knelt"})
-        mesVerbes.Add("kneel*", New List(Of String) From {"knelled", "knelled"})
+        mesVerbes.Add("kneel*", New List(Of String) From {"kneeled", "kneeled"})
         mesVerbes.Add("know", New List(Of String) From {"knew", "known"})
         mesVerbes.Add("lay", New List(Of String) From {"laid", "laid"})
         mesVerbes.Add("lead", New List(Of String) From {"led", "led"})
@@ -192,7 +192,7 @@ Module Irregulier
         mesVerbes.Add("run", New List(Of String) From {"ran", "run"})
         ' The key "saw" is also the past of "see", but keys are infinitives only. Looking up a
         ' past form returns that form's own entry if one exists, not the verb it belongs to.
-        mesVerbes.Add("saw", New List(Of String) From {"saw", "sawn"})
+        mesVerbes.Add("saw", New List(Of String) From {"sawed", "sawn"})
         mesVerbes.Add("saw*", New List(Of String) From {"sawed", "sawed"})
         mesVerbes.Add("say", New List(Of String) From {"said", "said"})
         mesVerbes.Add("see", New List(Of String) From {"saw", "seen"})
@@ -203,7 +203,7 @@ Module Irregulier
         ' the "*" variants.
         mesVerbes.Add("set", New List(Of String) From {"set", "set"})
         mesVerbes.Add("shake", New List(Of String) From {"shook", "shaken"})
-        mesVerbes.Add("shead", New List(Of String) From {"sheaded", "shorn"})
+        mesVerbes.Add("shear", New List(Of String) From {"sheared", "shorn"})
         mesVerbes.Add("shed", New List(Of String) From {"shed", "shed"})
         mesVerbes.Add("shine", New List(Of String) From {"shone", "shone"})
         mesVerbes.Add("shoe", New List(Of String) From {"shod", "shod"})
@@ -249,7 +249,7 @@ Module Irregulier
         mesVerbes.Add("sweat*", New List(Of String) From {"sweated", "sweated"})
         mesVerbes.Add("sweep", New List(Of String) From {"swept", "swept"})
         mesVerbes.Add("swell", New List(Of String) From {"swelled", "swollen"}) 'Swollen est plus un adjectif pour Collins mais c'était le participe dans Collins
-        mesVerbes.Add("swell*", New List(Of String) From {"sweated", "swollen"}) 'Swollen est plus un adjectif pour Collins mais c'était le participe dans Collins
+        mesVerbes.Add("swell*", New List(Of String) From {"swelled", "swollen"}) 'Swollen est plus un adjectif pour Collins mais c'était le participe dans Collins
         mesVerbes.Add("swim", New List(Of String) From {"swam", "swum"})
         mesVerbes.Add("swing", New List(Of String) From {"swung", "swung"})
         mesVerbes.Add("take", New List(Of String) From {"took", "taken"})

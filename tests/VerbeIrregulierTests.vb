@@ -44,6 +44,19 @@ Public Class VerbeIrregulierTests
         Ecrit(VerbeIrregulier, {"PresentContinu"}, 0, {"am " & participe1})
     End Sub
 
+    <Theory>
+    <InlineData("ListeVerbesIJ", "kneel* > s'agenouiller", "kneeled", "kneeled")>
+    <InlineData("ListeVerbesS", "saw > scier", "sawed", "sawn")>
+    <InlineData("ListeVerbesS", "shear > tondre (animal)", "sheared", "shorn")>
+    <InlineData("ListeVerbesS", "swell* > gonfler - enfler", "swelled", "swollen")>
+    Public Sub LesFormesDeLaTable(liste As String, choix As String, preterit As String, participe2 As String)
+        Conjugaisons.Show()
+        Conjugaisons.TroisiemeCG.PerformClick()
+        CType(ListeVerbesIrreguliers.Controls.Find(liste, True)(0), ComboBox).SelectedItem = choix
+        Assert.Equal(participe2, VerbeIrregulier.participe2.Text)
+        Ecrit(VerbeIrregulier, {"preterit"}, 0, {preterit})
+    End Sub
+
     <Fact>
     Public Sub LeaveEtSpellOuvrentLeurFenetre()
         Conjugaisons.Show()
