@@ -19,12 +19,15 @@ Public Class VerbeIrregulier
         Dim START As Integer
         Dim s1 As String
         ' This replaces ajout with a seven-entry array. Index 6, "es", is used only for the third
-        ' person of verbs ending in "o".
+        ' person of verbs ending in "o", "ch" or "sh".
         ajout = {"", "", "s", "", "", "", "es"}
         s1 = ""
         For i = 0 To 5
-            If i = 2 And derniereL = "o" Then ' he, she, it
+            If i = 2 And (derniereL = "o" Or derniereL2 = "ch" Or derniereL2 = "sh") Then ' he, she, it
                 s1 = s1 & pronom(i) & infinitif.Text & ajout(6) & vbCrLf
+            ElseIf i = 2 And derniereL = "y" And derniereL2 <> "ay" And derniereL2 <> "oy" And derniereL2 <> "ey" And derniereL2 <> "uy" Then
+                ' Consonant + y: "fly" gives "flies".
+                s1 = s1 & pronom(i) & Aconjuguer.Substring(0, Len(Aconjuguer) - 1) & "ies" & vbCrLf
             Else
                 s1 = s1 & pronom(i) & infinitif.Text & ajout(i) & vbCrLf
             End If
@@ -38,11 +41,14 @@ Public Class VerbeIrregulier
             START = InStr(START + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
             If START = 0 Then Exit While
             ' Only the third line, "he, she, it", gets its ending coloured: one letter for "s",
-            ' two for "es". With the LF at position 40, the "s" is at index 38, which is START -
-            ' 2.
+            ' two for "es", three for "ies". With the LF at position 40, the "s" is at index 38,
+            ' which is START - 2.
             If i = 3 Then
-                If derniereL = "o" Then
+                If derniereL = "o" Or derniereL2 = "ch" Or derniereL2 = "sh" Then
                     Conjugaison.Select(START - 3, 2)
+                    Conjugaison.SelectionColor = Color.Red
+                ElseIf derniereL = "y" And derniereL2 <> "ay" And derniereL2 <> "oy" And derniereL2 <> "ey" And derniereL2 <> "uy" Then
+                    Conjugaison.Select(START - 4, 3)
                     Conjugaison.SelectionColor = Color.Red
                 Else
                     Conjugaison.Select(START - 2, 1)

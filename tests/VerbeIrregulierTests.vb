@@ -45,6 +45,14 @@ Public Class VerbeIrregulierTests
     End Sub
 
     <Theory>
+    <InlineData("catch > attraper", "catches")>
+    <InlineData("fly > voler", "flies")>
+    Public Sub LaTroisiemePersonneDuPresent(choix As String, troisieme As String)
+        Irregulier.TrouverVerbe(choix)
+        Ecrit(VerbeIrregulier, {"present"}, 2, {troisieme})
+    End Sub
+
+    <Theory>
     <InlineData("ListeVerbesIJ", "kneel* > s'agenouiller", "kneeled", "kneeled")>
     <InlineData("ListeVerbesS", "saw > scier", "sawed", "sawn")>
     <InlineData("ListeVerbesS", "shear > tondre (animal)", "sheared", "shorn")>
