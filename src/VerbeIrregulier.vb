@@ -106,8 +106,8 @@ Public Class VerbeIrregulier
             START = InStr(START + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
             If START = 0 Then Exit While
             ' START is the 1-based position of the LF, so START - (4 + plus) is the first letter
-            ' of "ing", or of the doubled letter when plus is 1. With "sitting" and START = 50,
-            ' this gives Select(45, 4), which colours "ting".
+            ' of "ing", or of the doubled letter (the y of "lying") when plus is 1. With "sitting"
+            ' and START = 50, this gives Select(45, 4), which colours "ting".
             Conjugaison.Select(START - (4 + plus), 3 + plus)
             Conjugaison.SelectionColor = Color.Blue
         End While
@@ -219,13 +219,20 @@ Public Class VerbeIrregulier
         ' Aconjuguer needs at least two characters once the star is removed, or Substring throws.
         derniereL2 = Aconjuguer.Substring(Len(Aconjuguer) - 2, 2)
         plus = 0
-        If derniereL = "e" Then
+        ' "see" and "shoe" keep their e: "seeing", "shoeing".
+        If derniereL = "e" And derniereL2 <> "ee" And derniereL2 <> "oe" Then
             radical = Aconjuguer.Substring(0, Len(Aconjuguer) - 1)
             participe1.Text = radical & "ing"
+            If derniereL2 = "ie" Then
+                ' "lie" gives "lying", coloured over four letters like a doubled one.
+                participe1.Text = radical.Substring(0, Len(radical) - 1) & "ying"
+                plus = 1
+            End If
         Else
-            ' These endings double the last letter, e.g. get gives getting. Setting plus to 1
-            ' widens the coloured ending in the continuous tenses from "ing" to four letters.
-            If derniereL2 = "et" Or derniereL2 = "in" Or derniereL2 = "ut" Or derniereL2 = "id" Or derniereL2 = "it" Or derniereL2 = "un" Or derniereL2 = "im" Or derniereL2 = "ig" Then
+            ' These endings double the last letter, e.g. get gives getting, but not after an e:
+            ' meet gives meeting. Setting plus to 1 widens the coloured ending in the continuous
+            ' tenses from "ing" to four letters.
+            If (derniereL2 = "et" Or derniereL2 = "in" Or derniereL2 = "ut" Or derniereL2 = "id" Or derniereL2 = "it" Or derniereL2 = "un" Or derniereL2 = "im" Or derniereL2 = "ig" Or derniereL2 = "ed") AndAlso Aconjuguer.Substring(Len(Aconjuguer) - 3, 1) <> "e" Then
                 participe1.Text = infinitif.Text & derniereL & "ing"
                 plus = 1
             Else

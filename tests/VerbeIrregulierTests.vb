@@ -38,6 +38,11 @@ Public Class VerbeIrregulierTests
     <InlineData("run > courir", "running")>
     <InlineData("swim > nager", "swimming")>
     <InlineData("dig > creuser", "digging")>
+    <InlineData("shed > répandre - laisser tomber", "shedding")>
+    <InlineData("meet > rencontrer", "meeting")>
+    <InlineData("see > voir", "seeing")>
+    <InlineData("shoe > chausser", "shoeing")>
+    <InlineData("lie > s'allonger", "lying")>
     Public Sub LeParticipePresent(choix As String, participe1 As String)
         Irregulier.TrouverVerbe(choix)
         Assert.Equal(participe1, VerbeIrregulier.participe1.Text)
