@@ -49,8 +49,9 @@ Public Class VerbeRegulier
             ' all of "ies" is coloured.
             If i = 2 And derniereL = "y" And derniereL2 <> "ay" And derniereL2 <> "oy" And derniereL2 <> "ey" Then
                 pr = pr + pronom(i) + radical + endings(6) + vbCrLf
-            ElseIf i = 2 And derniereL = "s" Then
-                ' "es" is one letter longer than "s", so the coloured length grows by one.
+            ElseIf i = 2 And (derniereL = "s" Or derniereL = "x" Or derniereL = "z" Or (derniereL = "o" And derniereL2 <> "oo")) Then
+                ' "es" is one letter longer than "s", so the coloured length grows by one. "fix"
+                ' gives "fixes" and "echo" "echoes", but "shoo" takes only "s".
                 pr = pr + pronom(i) + Regulier.AconjuguerG1 + "es" + vbCrLf
                 plusPresent = plusPresent + 1
             ElseIf i = 2 And (derniereL2 = "sh" Or derniereL2 = "ch") Then
@@ -294,8 +295,8 @@ Public Class VerbeRegulier
             radical = Regulier.AconjuguerG1.Substring(0, Len(Regulier.AconjuguerG1) - 1)
             participe2.Text = Regulier.AconjuguerG1 + "d"
             ' règles pour les verbres en ee ie
-            If derniereL2 = "ee" Then
-                ' "agree" keeps its e: "agreeing".
+            If derniereL2 = "ee" Or derniereL2 = "oe" Or derniereL2 = "ye" Then
+                ' "agree", "canoe" and "dye" keep their e: "agreeing", "canoeing", "dyeing".
                 participe1.Text = Regulier.AconjuguerG1 + "ing"
             Else
                 participe1.Text = radical + "ing"

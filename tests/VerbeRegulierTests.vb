@@ -20,10 +20,15 @@ Public Class VerbeRegulierTests
     <InlineData("like > aimer", "like", "liked", "liking", "likes")>
     <InlineData("agree > admettre - être d'accord", "agree", "agreed", "agreeing", "agrees")>
     <InlineData("die > mourir", "die", "died", "dying", "dies")>
+    <InlineData("canoe > faire du canoë", "canoe", "canoed", "canoeing", "canoes")>
+    <InlineData("dye > teindre", "dye", "dyed", "dyeing", "dyes")>
     <InlineData("play > jouer", "play", "played", "playing", "plays")>
     <InlineData("stop* > arrêter", "stop", "stopped", "stopping", "stops")>
     <InlineData("kiss > embrasser", "kiss", "kissed", "kissing", "kisses")>
     <InlineData("wash > laver", "wash", "washed", "washing", "washes")>
+    <InlineData("fix > fixer - s'occuper de", "fix", "fixed", "fixing", "fixes")>
+    <InlineData("buzz > boudonner", "buzz", "buzzed", "buzzing", "buzzes")>
+    <InlineData("echo > répéter - résonner", "echo", "echoed", "echoing", "echoes")>
     <InlineData("bus* > acheminer en autobus", "bus", "bussed", "bussing", "busses")>
     Public Sub LesReglesDOrthographe(choix As String, infinitif As String, participe2 As String, participe1 As String, troisieme As String)
         Regulier.TrouverVerbeG1(choix)
