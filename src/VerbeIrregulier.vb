@@ -18,6 +18,8 @@ Public Class VerbeIrregulier
         Dim i As Integer
         Dim START As Integer
         Dim s1 As String
+        ' How many letters of the third person's ending get coloured: "s", "es" or "ies".
+        Dim plusPresent As Integer = 1
         ' This replaces ajout with a seven-entry array. Index 6, "es", is used only for the third
         ' person of verbs ending in "o", "ch" or "sh".
         ajout = {"", "", "s", "", "", "", "es"}
@@ -25,9 +27,11 @@ Public Class VerbeIrregulier
         For i = 0 To 5
             If i = 2 And (derniereL = "o" Or derniereL2 = "ch" Or derniereL2 = "sh") Then ' he, she, it
                 s1 = s1 & pronom(i) & infinitif.Text & ajout(6) & vbCrLf
+                plusPresent = 2
             ElseIf i = 2 And derniereL = "y" And derniereL2 <> "ay" And derniereL2 <> "oy" And derniereL2 <> "ey" And derniereL2 <> "uy" Then
                 ' Consonant + y: "fly" gives "flies".
                 s1 = s1 & pronom(i) & Aconjuguer.Substring(0, Len(Aconjuguer) - 1) & "ies" & vbCrLf
+                plusPresent = 3
             Else
                 s1 = s1 & pronom(i) & infinitif.Text & ajout(i) & vbCrLf
             End If
@@ -44,16 +48,8 @@ Public Class VerbeIrregulier
             ' two for "es", three for "ies". With the LF at position 40, the "s" is at index 38,
             ' which is START - 2.
             If i = 3 Then
-                If derniereL = "o" Or derniereL2 = "ch" Or derniereL2 = "sh" Then
-                    Conjugaison.Select(START - 3, 2)
-                    Conjugaison.SelectionColor = Color.Red
-                ElseIf derniereL = "y" And derniereL2 <> "ay" And derniereL2 <> "oy" And derniereL2 <> "ey" And derniereL2 <> "uy" Then
-                    Conjugaison.Select(START - 4, 3)
-                    Conjugaison.SelectionColor = Color.Red
-                Else
-                    Conjugaison.Select(START - 2, 1)
-                    Conjugaison.SelectionColor = Color.Red
-                End If
+                Conjugaison.Select(START - (plusPresent + 1), plusPresent)
+                Conjugaison.SelectionColor = Color.Red
             End If
             i += 1
         End While
