@@ -48,7 +48,7 @@ Public Class Conjugaisons
     ''' <summary>
     ''' AutresVerbes sits in the regular verbs group and opens the regular list.
     ''' </summary>
-    Private Sub AutreVerbes_Click(sender As Object, e As EventArgs) Handles AutresVerbes.Click
+    Private Sub AutresVerbes_Click(sender As Object, e As EventArgs) Handles AutresVerbes.Click
         ListeVerbesReguliers.Show()
         Me.Hide()
     End Sub

@@ -21,7 +21,7 @@ Public Class ListeVerbesIrreguliers
         Irregulier.TrouverVerbe(ListeVerbesC.SelectedItem.ToString)
     End Sub
 
-    Private Sub ListeVerbeD_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListeVerbesD.SelectedIndexChanged
+    Private Sub ListeVerbesD_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListeVerbesD.SelectedIndexChanged
         Irregulier.TrouverVerbe(ListeVerbesD.SelectedItem.ToString)
     End Sub
 

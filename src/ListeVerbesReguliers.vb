@@ -23,7 +23,7 @@ Public Class ListeVerbesReguliers
 
     End Sub
 
-    Private Sub ListeVerbeD_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListeVerbesD.SelectedIndexChanged
+    Private Sub ListeVerbesD_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListeVerbesD.SelectedIndexChanged
         TrouverVerbeG1(ListeVerbesD.SelectedItem.ToString)
     End Sub
 

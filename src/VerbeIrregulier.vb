@@ -189,7 +189,7 @@ Public Class VerbeIrregulier
             START = InStr(START + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
             If START = 0 Then Exit While
             ' This colours the same ending width as in PresentContinu_Click and depends on plus
-            ' from VerbeIrregulier_Activated.
+            ' from VerbeIrregulier_Load.
             Conjugaison.Select(START - (4 + plus), 3 + plus)
             Conjugaison.SelectionColor = Color.Blue
         End While
@@ -200,7 +200,7 @@ Public Class VerbeIrregulier
     ''' verb is chosen. It hides the verb list and fills the labels from Aconjuguer, mesVerbes and
     ''' LaTraduction.
     ''' </summary>
-    Private Sub VerbeIrregulier_Activated(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub VerbeIrregulier_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         ListeVerbesIrreguliers.Hide()
         ' These lookups use Aconjuguer before its trailing "*" is removed, so the key passed to
         ' mesVerbes keeps the star. Moving them below the strip would change the key.
@@ -238,7 +238,7 @@ Public Class VerbeIrregulier
         traduction.Text = LaTraduction
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As System.EventArgs) Handles Button1.Click
         Conditionnelirreguliers.Close()
         ' Me.Close raises FormClosing, which again closes the conditional form and shows the next
         ' form.

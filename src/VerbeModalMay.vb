@@ -23,7 +23,7 @@ Public Class VerbeModalMay
         InfoVerbeMay.Show()
     End Sub
 
-    Private Sub present_Click_1(sender As Object, e As EventArgs) Handles present.Click
+    Private Sub present_Click(sender As Object, e As EventArgs) Handles present.Click
         Dim mots As String = ""
         Dim phrase As String = "may"
 

@@ -9,7 +9,7 @@ Public Class VerbeRegulier
     ''' <summary>
     ''' plus, plus1 and plus2 are how many characters at the end of a line get coloured: the
     ''' third-person present ending, the past participle ending and the present participle ending.
-    ''' VerbeRegulier_Activated sets them.
+    ''' VerbeRegulier_Load sets them.
     ''' </summary>
     Dim plus As Integer
     Dim plus1 As Integer
@@ -17,7 +17,7 @@ Public Class VerbeRegulier
 
     ''' <summary>
     ''' Verb without its last letter. It is set only by the E and Y rules in
-    ''' VerbeRegulier_Activated, and present_Click uses it only for the Y rule.
+    ''' VerbeRegulier_Load, and present_Click uses it only for the Y rule.
     ''' </summary>
     Dim radical As String
     Dim derniereL As String
@@ -268,7 +268,7 @@ Public Class VerbeRegulier
     ''' Runs once per verb, when the form is loaded, since the "*" rule below strips the star from
     ''' Regulier.AconjuguerG1. Every path closes the form before another verb is chosen.
     ''' </summary>
-    Private Sub VerbeRegulier_Activated(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub VerbeRegulier_Load(sender As Object, e As EventArgs) Handles Me.Load
         ListeVerbesReguliers.Hide()
 
         infinitif.Text = Regulier.AconjuguerG1
