@@ -212,7 +212,7 @@ Public Class VerbeBe
     ''' This shows the ConditionnelBe instance reached through its class name, the same one that is
     ''' closed when this form closes.
     ''' </summary>
-    Private Sub BtnSubjonctif_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSubjonctif.Click
+    Private Sub BtnConditionnel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnConditionnel.Click
         ConditionnelBe.Show()
     End Sub
 

@@ -33,7 +33,7 @@ Partial Class VerbeHave
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.BtnSubjonctif = New System.Windows.Forms.Button()
+        Me.BtnConditionnel = New System.Windows.Forms.Button()
         Me.participe2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -152,16 +152,16 @@ Partial Class VerbeHave
         Me.Label4.Text = "Indicatif"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'BtnSubjonctif
+        'BtnConditionnel
         '
-        Me.BtnSubjonctif.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BtnSubjonctif.ForeColor = System.Drawing.Color.Green
-        Me.BtnSubjonctif.Location = New System.Drawing.Point(12, 349)
-        Me.BtnSubjonctif.Name = "BtnSubjonctif"
-        Me.BtnSubjonctif.Size = New System.Drawing.Size(390, 36)
-        Me.BtnSubjonctif.TabIndex = 206
-        Me.BtnSubjonctif.Text = "Conditionnel"
-        Me.BtnSubjonctif.UseVisualStyleBackColor = True
+        Me.BtnConditionnel.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BtnConditionnel.ForeColor = System.Drawing.Color.Green
+        Me.BtnConditionnel.Location = New System.Drawing.Point(12, 349)
+        Me.BtnConditionnel.Name = "BtnConditionnel"
+        Me.BtnConditionnel.Size = New System.Drawing.Size(390, 36)
+        Me.BtnConditionnel.TabIndex = 206
+        Me.BtnConditionnel.Text = "Conditionnel"
+        Me.BtnConditionnel.UseVisualStyleBackColor = True
         '
         'participe2
         '
@@ -310,7 +310,7 @@ Partial Class VerbeHave
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.BtnSubjonctif)
+        Me.Controls.Add(Me.BtnConditionnel)
         Me.Controls.Add(Me.participe2)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
@@ -341,7 +341,7 @@ Partial Class VerbeHave
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents BtnSubjonctif As System.Windows.Forms.Button
+    Friend WithEvents BtnConditionnel As System.Windows.Forms.Button
     Friend WithEvents participe2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label

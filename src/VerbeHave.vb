@@ -203,7 +203,7 @@ Public Class VerbeHave
         traduction.Text = "avoir"
     End Sub
 
-    Private Sub BtnSubjonctif_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSubjonctif.Click
+    Private Sub BtnConditionnel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnConditionnel.Click
         ConditionnelHave.Show()
     End Sub
 

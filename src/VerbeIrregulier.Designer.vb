@@ -32,7 +32,7 @@ Partial Class VerbeIrregulier
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.BtnSubjonctif = New System.Windows.Forms.Button()
+        Me.BtnConditionnel = New System.Windows.Forms.Button()
         Me.participe2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -143,16 +143,16 @@ Partial Class VerbeIrregulier
         Me.Label4.Text = "Indicatif"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'BtnSubjonctif
+        'BtnConditionnel
         '
-        Me.BtnSubjonctif.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BtnSubjonctif.ForeColor = System.Drawing.Color.Green
-        Me.BtnSubjonctif.Location = New System.Drawing.Point(14, 343)
-        Me.BtnSubjonctif.Name = "BtnSubjonctif"
-        Me.BtnSubjonctif.Size = New System.Drawing.Size(390, 36)
-        Me.BtnSubjonctif.TabIndex = 155
-        Me.BtnSubjonctif.Text = "Conditionnel"
-        Me.BtnSubjonctif.UseVisualStyleBackColor = True
+        Me.BtnConditionnel.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BtnConditionnel.ForeColor = System.Drawing.Color.Green
+        Me.BtnConditionnel.Location = New System.Drawing.Point(14, 343)
+        Me.BtnConditionnel.Name = "BtnConditionnel"
+        Me.BtnConditionnel.Size = New System.Drawing.Size(390, 36)
+        Me.BtnConditionnel.TabIndex = 155
+        Me.BtnConditionnel.Text = "Conditionnel"
+        Me.BtnConditionnel.UseVisualStyleBackColor = True
         '
         'participe2
         '
@@ -310,7 +310,7 @@ Partial Class VerbeIrregulier
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.BtnSubjonctif)
+        Me.Controls.Add(Me.BtnConditionnel)
         Me.Controls.Add(Me.participe2)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
@@ -345,7 +345,7 @@ Partial Class VerbeIrregulier
     Friend WithEvents Label6 As Label
     Friend WithEvents Button1 As Button
     Friend WithEvents Label4 As Label
-    Friend WithEvents BtnSubjonctif As Button
+    Friend WithEvents BtnConditionnel As Button
     Friend WithEvents participe2 As Label
     Friend WithEvents Label3 As Label
     Friend WithEvents Label2 As Label

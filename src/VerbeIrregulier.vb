@@ -408,7 +408,7 @@ Public Class VerbeIrregulier
         End While
     End Sub
 
-    Private Sub BtnSubjonctif_Click(sender As Object, e As System.EventArgs) Handles BtnSubjonctif.Click
+    Private Sub BtnConditionnel_Click(sender As Object, e As System.EventArgs) Handles BtnConditionnel.Click
         Conditionnelirreguliers.infinitif.Text = infinitif.Text
         Conditionnelirreguliers.participe1.Text = participe1.Text
         Conditionnelirreguliers.participe2.Text = participe2.Text

@@ -36,7 +36,7 @@ Partial Class VerbeRegulier
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.participe2 = New System.Windows.Forms.Label()
-        Me.BtnSubjonctif = New System.Windows.Forms.Button()
+        Me.BtnConditionnel = New System.Windows.Forms.Button()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Label6 = New System.Windows.Forms.Label()
@@ -182,16 +182,16 @@ Partial Class VerbeRegulier
         Me.participe2.TabIndex = 35
         Me.participe2.Text = "cccccccccccccc"
         '
-        'BtnSubjonctif
+        'BtnConditionnel
         '
-        Me.BtnSubjonctif.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BtnSubjonctif.ForeColor = System.Drawing.Color.Green
-        Me.BtnSubjonctif.Location = New System.Drawing.Point(5, 351)
-        Me.BtnSubjonctif.Name = "BtnSubjonctif"
-        Me.BtnSubjonctif.Size = New System.Drawing.Size(390, 36)
-        Me.BtnSubjonctif.TabIndex = 36
-        Me.BtnSubjonctif.Text = " Conditionnel"
-        Me.BtnSubjonctif.UseVisualStyleBackColor = True
+        Me.BtnConditionnel.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BtnConditionnel.ForeColor = System.Drawing.Color.Green
+        Me.BtnConditionnel.Location = New System.Drawing.Point(5, 351)
+        Me.BtnConditionnel.Name = "BtnConditionnel"
+        Me.BtnConditionnel.Size = New System.Drawing.Size(390, 36)
+        Me.BtnConditionnel.TabIndex = 36
+        Me.BtnConditionnel.Text = " Conditionnel"
+        Me.BtnConditionnel.UseVisualStyleBackColor = True
         '
         'Label4
         '
@@ -311,7 +311,7 @@ Partial Class VerbeRegulier
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.BtnSubjonctif)
+        Me.Controls.Add(Me.BtnConditionnel)
         Me.Controls.Add(Me.participe2)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
@@ -349,7 +349,7 @@ Partial Class VerbeRegulier
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents participe2 As System.Windows.Forms.Label
-    Friend WithEvents BtnSubjonctif As System.Windows.Forms.Button
+    Friend WithEvents BtnConditionnel As System.Windows.Forms.Button
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Label6 As System.Windows.Forms.Label

@@ -342,7 +342,7 @@ Public Class VerbeRegulier
 
     End Sub
 
-    Private Sub BtnSubjonctif_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSubjonctif.Click
+    Private Sub BtnConditionnel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnConditionnel.Click
 
         ' The conditional view gets the forms and the ending lengths so it can colour the same
         ' way. plus1 and plus2 are passed as text.

@@ -4,7 +4,7 @@ Public Class ConditionnelTests
     <Fact>
     Public Sub LeConditionnelDUnVerbeRegulier()
         Regulier.TrouverVerbeG1("stop* > arrêter")
-        VerbeRegulier.BtnSubjonctif.PerformClick()
+        VerbeRegulier.BtnConditionnel.PerformClick()
         Dim conditionnel = ConditionnelReguliers
         Assert.Equal("arrêter", conditionnel.traduction.Text)
         Ecrit(conditionnel, {"present", "PresentContinu", "preterit", "PreteritContinu"}, 3,
@@ -16,7 +16,7 @@ Public Class ConditionnelTests
     <Fact>
     Public Sub LeConditionnelDUnVerbeIrregulier()
         Irregulier.TrouverVerbe("begin > commencer")
-        VerbeIrregulier.BtnSubjonctif.PerformClick()
+        VerbeIrregulier.BtnConditionnel.PerformClick()
         Dim conditionnel = Conditionnelirreguliers
         Ecrit(conditionnel, {"preterit", "PreteritContinu"}, 2, {"would have begun", "would have been beginning"})
         conditionnel.Button1.PerformClick()

@@ -31,14 +31,14 @@ Public Class ConjugaisonsTests
         Conjugaisons.Etre.PerformClick()
         Activer(VerbeBe)
         Ecrit(VerbeBe, {"present", "preterit", "PresentPerfectContinu"}, 2, {"is    ", "was  ", "has   been being"})
-        VerbeBe.BtnSubjonctif.PerformClick()
+        VerbeBe.BtnConditionnel.PerformClick()
         Ecrit(ConditionnelBe, {"preterit"}, 0, {"would have been"})
         VerbeBe.Button1.PerformClick()
 
         Conjugaisons.Avoir.PerformClick()
         Activer(VerbeHave)
         Ecrit(VerbeHave, {"present", "preterit", "futurAnterieur"}, 2, {"has   ", "had", "will have had"})
-        VerbeHave.BtnSubjonctif.PerformClick()
+        VerbeHave.BtnConditionnel.PerformClick()
         Ecrit(ConditionnelHave, {"PresentContinu"}, 0, {"would be having"})
     End Sub
 

@@ -22,7 +22,7 @@ Public Class VerbeIrregulierTests
         Conjugaisons.Show()
         Conjugaisons.TroisiemeCG.PerformClick()
         ListeVerbesIrreguliers.ListeVerbesB.SelectedItem = "bear* > porter - naître"
-        VerbeIrregulier.BtnSubjonctif.PerformClick()
+        VerbeIrregulier.BtnConditionnel.PerformClick()
         ' Activated when the window opens, then again when it comes back from the conditional.
         Activer(VerbeIrregulier)
         Activer(VerbeIrregulier)

@@ -52,7 +52,7 @@ Public Class VerbeRegulierTests
     <Fact>
     Public Sub UnVerbeEtoileGardeSesFormesQuandLaFenetreRevient()
         Regulier.TrouverVerbeG1("dam* > construire un barrage sur")
-        VerbeRegulier.BtnSubjonctif.PerformClick()
+        VerbeRegulier.BtnConditionnel.PerformClick()
         ' Activated when the window opens, then again when it comes back from the conditional.
         Activer(VerbeRegulier)
         Activer(VerbeRegulier)
