@@ -26,17 +26,17 @@ Public Class ConditionnelBe
         ' The colouring is done only after Text is set, because replacing Text drops any earlier
         ' colouring.
         Me.Conjugaison.Text = tout
-        Dim nb As Integer = 1
-        Dim incr As Integer
+        Dim indice As Integer = 1
+        Dim longueur As Integer
         Dim p As Integer = 0
         Do
             ' InStr counts from 1 and starts after the previous hit, so each pass finds the next
             ' line's "would ". The first search starts at 2, which works because the text opens
             ' with the pronoun "I".
-            nb = InStr(nb + 1, Me.Conjugaison.Text, condi(p))
-            incr = condi(p).Length
-            ' Select counts from 0, hence nb - 1.
-            Me.Conjugaison.Select(nb - 1, incr)
+            indice = InStr(indice + 1, Me.Conjugaison.Text, condi(p))
+            longueur = condi(p).Length
+            ' Select counts from 0, hence indice - 1.
+            Me.Conjugaison.Select(indice - 1, longueur)
             Me.Conjugaison.SelectionColor = Color.Blue
             ' This runs exactly six times, so every line must contain condi(p).
             p = p + 1
@@ -54,24 +54,24 @@ Public Class ConditionnelBe
             tout = tout & pronom(t) & condi(t) & "be " & participe1.Text & vbCrLf
         Next
         Me.Conjugaison.Text = tout
-        Dim nb As Integer = 1
-        Dim incr As Integer
+        Dim indice As Integer = 1
+        Dim longueur As Integer
         Dim p As Integer = 0
         Do
-            nb = InStr(nb + 1, Me.Conjugaison.Text, condi(p))
-            incr = condi(p).Length
-            Me.Conjugaison.Select(nb - 1, incr)
+            indice = InStr(indice + 1, Me.Conjugaison.Text, condi(p))
+            longueur = condi(p).Length
+            Me.Conjugaison.Select(indice - 1, longueur)
             Me.Conjugaison.SelectionColor = Color.Blue
             p = p + 1
         Loop Until p > 5
-        nb = 1
-        Do Until nb = 0
-            ' nb is the one-based position of each line feed. The three characters just before it,
-            ' the ending of participe1, get highlighted. The loop stops when InStr returns 0 after
-            ' the last line.
-            nb = InStr(nb + 1, Me.Conjugaison.Text, Chr(10))
-            If nb <> 0 Then
-                Me.Conjugaison.Select(nb - 4, 3)
+        indice = 1
+        Do Until indice = 0
+            ' indice is the one-based position of each line feed. The three characters just before
+            ' it, the ending of participe1, get highlighted. The loop stops when InStr returns 0
+            ' after the last line.
+            indice = InStr(indice + 1, Me.Conjugaison.Text, Chr(10))
+            If indice <> 0 Then
+                Me.Conjugaison.Select(indice - 4, 3)
                 Me.Conjugaison.SelectionColor = Color.Blue
             Else
                 Exit Do
@@ -90,24 +90,24 @@ Public Class ConditionnelBe
             tout = tout & pronom(t) & condi(t) & "have " & participe2.Text & vbCrLf
         Next
         Me.Conjugaison.Text = tout
-        Dim nb As Integer = 1
-        Dim incr As Integer
+        Dim indice As Integer = 1
+        Dim longueur As Integer
         Dim p As Integer = 0
         Do
-            nb = InStr(nb + 1, Me.Conjugaison.Text, condi(p))
-            incr = condi(p).Length
-            Me.Conjugaison.Select(nb - 1, incr)
+            indice = InStr(indice + 1, Me.Conjugaison.Text, condi(p))
+            longueur = condi(p).Length
+            Me.Conjugaison.Select(indice - 1, longueur)
             Me.Conjugaison.SelectionColor = Color.Blue
             p = p + 1
         Loop Until p > 5
-        nb = 1
+        indice = 1
         p = 0
         Do
             ' This searches for participe2 six times, one per line, so participe2 must not also
             ' occur in the pronouns or in the auxiliaries.
-            nb = InStr(nb + 1, Me.Conjugaison.Text, participe2.Text)
-            incr = participe2.Text.Length
-            Me.Conjugaison.Select(nb - 1, incr)
+            indice = InStr(indice + 1, Me.Conjugaison.Text, participe2.Text)
+            longueur = participe2.Text.Length
+            Me.Conjugaison.Select(indice - 1, longueur)
             Me.Conjugaison.SelectionColor = Color.Blue
             p = p + 1
         Loop Until p > 5
@@ -124,21 +124,21 @@ Public Class ConditionnelBe
             tout = tout & pronom(t) & condi(t) & "have been " & participe1.Text & vbCrLf
         Next
         Me.Conjugaison.Text = tout
-        Dim nb As Integer = 1
-        Dim incr As Integer
+        Dim indice As Integer = 1
+        Dim longueur As Integer
         Dim p As Integer = 0
         Do
-            nb = InStr(nb + 1, Me.Conjugaison.Text, condi(p))
-            incr = condi(p).Length
-            Me.Conjugaison.Select(nb - 1, incr)
+            indice = InStr(indice + 1, Me.Conjugaison.Text, condi(p))
+            longueur = condi(p).Length
+            Me.Conjugaison.Select(indice - 1, longueur)
             Me.Conjugaison.SelectionColor = Color.Blue
             p = p + 1
         Loop Until p > 5
-        nb = 1
-        Do Until nb = 0
-            nb = InStr(nb + 1, Me.Conjugaison.Text, Chr(10))
-            If nb <> 0 Then
-                Me.Conjugaison.Select(nb - 4, 3)
+        indice = 1
+        Do Until indice = 0
+            indice = InStr(indice + 1, Me.Conjugaison.Text, Chr(10))
+            If indice <> 0 Then
+                Me.Conjugaison.Select(indice - 4, 3)
                 Me.Conjugaison.SelectionColor = Color.Blue
             Else
                 Exit Do

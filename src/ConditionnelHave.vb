@@ -12,80 +12,80 @@ Public Class ConditionnelHave
     ''' </summary>
     Private Sub present_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles present.Click
         Dim conj As String
-        Dim prono As String() = {"would ", "would ", "would ", "would ", "would ", "would "}
+        Dim condi As String() = {"would ", "would ", "would ", "would ", "would ", "would "}
 
         conj = ""
         For i = 0 To 5
-            conj = conj & pronom(i) & prono(i) & infinitif.Text & vbNewLine
+            conj = conj & pronom(i) & condi(i) & infinitif.Text & vbNewLine
         Next
         Conjugaison.Text = conj
-        Dim Rep As Integer = 1
-        Dim [long] As Integer
+        Dim indice As Integer = 1
+        Dim longueur As Integer
         For i = 0 To 5
             ' InStr is 1-based; starting each search one past the previous match walks through the
             ' six "would " in order, one per line.
-            Rep = InStr(Rep + 1, Conjugaison.Text, prono(i))
-            [long] = prono(i).Length
-            ' Select takes a 0-based index, hence Rep - 1.
-            Conjugaison.Select(Rep - 1, [long])
+            indice = InStr(indice + 1, Conjugaison.Text, condi(i))
+            longueur = condi(i).Length
+            ' Select takes a 0-based index, hence indice - 1.
+            Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
         Next
     End Sub
 
     Private Sub PresentContinu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PresentContinu.Click
         Dim conj As String
-        Dim prono As String() = {"would ", "would ", "would ", "would ", "would ", "would "}
+        Dim condi As String() = {"would ", "would ", "would ", "would ", "would ", "would "}
 
         conj = ""
         For i = 0 To 5
-            conj = conj & pronom(i) & prono(i) & "be " & participe1.Text & vbNewLine
+            conj = conj & pronom(i) & condi(i) & "be " & participe1.Text & vbNewLine
         Next
         Conjugaison.Text = conj
-        Dim Rep As Integer = 1
-        Dim [long] As Integer
+        Dim indice As Integer = 1
+        Dim longueur As Integer
         For i = 0 To 5
-            Rep = InStr(Rep + 1, Conjugaison.Text, prono(i))
-            [long] = prono(i).Length
-            Conjugaison.Select(Rep - 1, [long])
+            indice = InStr(indice + 1, Conjugaison.Text, condi(i))
+            longueur = condi(i).Length
+            Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
         Next
-        Rep = 1
+        indice = 1
         ' InStr returns 0 after the last line feed, which ends the loop.
-        While Rep <> 0
-            Rep = InStr(Rep + 1, Conjugaison.Text, vbLf)
-            If (Rep = 0) Then Exit While
-            ' Rep is the 1-based position of the line feed, so 3 characters from Rep - 4 are the
-            ' "ing" ending of participe1 just before it.
-            Conjugaison.Select(Rep - 4, 3)
+        While indice <> 0
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf)
+            If (indice = 0) Then Exit While
+            ' indice is the 1-based position of the line feed, so 3 characters from indice - 4 are
+            ' the "ing" ending of participe1 just before it.
+            Conjugaison.Select(indice - 4, 3)
             Conjugaison.SelectionColor = Color.Blue
         End While
     End Sub
 
     Private Sub preterit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles preterit.Click
         Dim conj As String
-        Dim prono As String() = {"would ", "would ", "would ", "would ", "would ", "would "}
+        Dim condi As String() = {"would ", "would ", "would ", "would ", "would ", "would "}
 
         conj = ""
         For i = 0 To 5
-            conj = conj & pronom(i) & prono(i) & "have " & participe2.Text & vbNewLine
+            conj = conj & pronom(i) & condi(i) & "have " & participe2.Text & vbNewLine
         Next
         Conjugaison.Text = conj
-        Dim Rep As Integer = 1
-        Dim [long] As Integer
+        Dim indice As Integer = 1
+        Dim longueur As Integer
 
         For i = 0 To 5
-            Rep = InStr(Rep + 1, Conjugaison.Text, prono(i))
-            [long] = prono(i).Length
-            Conjugaison.Select(Rep - 1, [long])
+            indice = InStr(indice + 1, Conjugaison.Text, condi(i))
+            longueur = condi(i).Length
+            Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
         Next
 
         ' Restarts from the beginning so every occurrence of participe2 is coloured, one per line.
-        Rep = 1
+        indice = 1
         For i = 0 To 5
-            Rep = InStr(Rep + 1, Conjugaison.Text, participe2.Text)
-            [long] = participe2.Text.Length
-            Conjugaison.Select(Rep - 1, [long])
+            indice = InStr(indice + 1, Conjugaison.Text, participe2.Text)
+            longueur = participe2.Text.Length
+            Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
         Next
 
@@ -93,26 +93,26 @@ Public Class ConditionnelHave
 
     Private Sub PreteritContinu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreteritContinu.Click
         Dim conj As String
-        Dim prono As String() = {"would ", "would ", "would ", "would ", "would ", "would "}
+        Dim condi As String() = {"would ", "would ", "would ", "would ", "would ", "would "}
 
         conj = ""
         For i = 0 To 5
-            conj = conj & pronom(i) & prono(i) & "have been " & participe1.Text & vbNewLine
+            conj = conj & pronom(i) & condi(i) & "have been " & participe1.Text & vbNewLine
         Next
         Conjugaison.Text = conj
-        Dim Rep As Integer = 1
-        Dim [long] As Integer
+        Dim indice As Integer = 1
+        Dim longueur As Integer
         For i = 0 To 5
-            Rep = InStr(Rep + 1, Conjugaison.Text, prono(i))
-            [long] = prono(i).Length
-            Conjugaison.Select(Rep - 1, [long])
+            indice = InStr(indice + 1, Conjugaison.Text, condi(i))
+            longueur = condi(i).Length
+            Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
         Next
-        Rep = 1
-        While Rep <> 0
-            Rep = InStr(Rep + 1, Conjugaison.Text, vbLf)
-            If (Rep = 0) Then Exit While
-            Conjugaison.Select(Rep - 4, 3)
+        indice = 1
+        While indice <> 0
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf)
+            If (indice = 0) Then Exit While
+            Conjugaison.Select(indice - 4, 3)
             Conjugaison.SelectionColor = Color.Blue
         End While
     End Sub

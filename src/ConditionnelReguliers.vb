@@ -49,17 +49,17 @@ Public Class ConditionnelReguliers
             tout = tout & pronom(t) & "would " & forme & vbCrLf
         Next
         Me.Conjugaison.Text = tout
-        Dim nb As Integer = 1
+        Dim indice As Integer = 1
         For p = 0 To 5
-            nb = InStr(nb + 1, Me.Conjugaison.Text, "would ")
-            Me.Conjugaison.Select(nb - 1, 6)
+            indice = InStr(indice + 1, Me.Conjugaison.Text, "would ")
+            Me.Conjugaison.Select(indice - 1, 6)
             Me.Conjugaison.SelectionColor = Color.Blue
         Next
-        nb = 1
+        indice = 1
         Do While fin > 0
-            nb = InStr(nb + 1, Me.Conjugaison.Text, Chr(10))
-            If nb = 0 Then Exit Do
-            Me.Conjugaison.Select(nb - (fin + 1), fin)
+            indice = InStr(indice + 1, Me.Conjugaison.Text, Chr(10))
+            If indice = 0 Then Exit Do
+            Me.Conjugaison.Select(indice - (fin + 1), fin)
             Me.Conjugaison.SelectionColor = Color.Blue
         Loop
     End Sub
