@@ -11,26 +11,26 @@ Public Class VerbeModalWill
 
 
     Private Sub present_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles present.Click
-        Dim T As String = ""
-        Dim h As String = "will"
+        Dim mots As String = ""
+        Dim phrase As String = "will"
         Dim i As Integer = 0
         ' Builds six lines, each ending in a newline.
         Do
-            T = T & pronom(i) & h & vbNewLine
+            mots = mots & pronom(i) & phrase & vbNewLine
             i = i + 1
         Loop While i <= 5
-        Conjugaison.Text = T
+        Conjugaison.Text = mots
     End Sub
 
     Private Sub preterit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles preterit.Click
-        Dim T As String = ""
-        Dim h As String = "would"
+        Dim mots As String = ""
+        Dim phrase As String = "would"
         Dim i As Integer = 0
         Do
-            T = T & pronom(i) & h & vbNewLine
+            mots = mots & pronom(i) & phrase & vbNewLine
             i = i + 1
         Loop While i <= 5
-        Conjugaison.Text = T
+        Conjugaison.Text = mots
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
