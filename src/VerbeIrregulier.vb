@@ -14,41 +14,40 @@ Public Class VerbeIrregulier
     Private pronom() As String = {"I................ ", "you........... ", "he, she, it. ", "we............ ", "you........... ", "they.......... "}
 
     Private Sub present_Click(sender As Object, e As System.EventArgs) Handles present.Click
-        Dim ajout(5) As String
+        Dim ajout() As String
         Dim i As Integer
-        Dim START As Integer
-        Dim s1 As String
+        Dim indice As Integer
+        Dim verbeEntier As String
         ' How many letters of the third person's ending get coloured: "s", "es" or "ies".
         Dim plusPresent As Integer = 1
-        ' This replaces ajout with a seven-entry array. Index 6, "es", is used only for the third
-        ' person of verbs ending in "o", "ch" or "sh".
+        ' Index 6, "es", is used only for the third person of verbs ending in "o", "ch" or "sh".
         ajout = {"", "", "s", "", "", "", "es"}
-        s1 = ""
+        verbeEntier = ""
         For i = 0 To 5
             If i = 2 And (derniereL = "o" Or derniereL2 = "ch" Or derniereL2 = "sh") Then ' he, she, it
-                s1 = s1 & pronom(i) & infinitif.Text & ajout(6) & vbCrLf
+                verbeEntier = verbeEntier & pronom(i) & infinitif.Text & ajout(6) & vbCrLf
                 plusPresent = 2
             ElseIf i = 2 And derniereL = "y" And derniereL2 <> "ay" And derniereL2 <> "oy" And derniereL2 <> "ey" And derniereL2 <> "uy" Then
                 ' Consonant + y: "fly" gives "flies".
-                s1 = s1 & pronom(i) & Aconjuguer.Substring(0, Len(Aconjuguer) - 1) & "ies" & vbCrLf
+                verbeEntier = verbeEntier & pronom(i) & Aconjuguer.Substring(0, Len(Aconjuguer) - 1) & "ies" & vbCrLf
                 plusPresent = 3
             Else
-                s1 = s1 & pronom(i) & infinitif.Text & ajout(i) & vbCrLf
+                verbeEntier = verbeEntier & pronom(i) & infinitif.Text & ajout(i) & vbCrLf
             End If
         Next
-        Conjugaison.Text = s1
-        START = 1
+        Conjugaison.Text = verbeEntier
+        indice = 1
         i = 1
-        While START <> 0
+        While indice <> 0
             ' RichTextBox.Text keeps each line break as a single LF, so the character just before
             ' an LF is the last letter of that line. A CR there would shift these offsets by one.
-            START = InStr(START + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
-            If START = 0 Then Exit While
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
+            If indice = 0 Then Exit While
             ' Only the third line, "he, she, it", gets its ending coloured: one letter for "s",
             ' two for "es", three for "ies". With the LF at position 40, the "s" is at index 38,
-            ' which is START - 2.
+            ' which is indice - 2.
             If i = 3 Then
-                Conjugaison.Select(START - (plusPresent + 1), plusPresent)
+                Conjugaison.Select(indice - (plusPresent + 1), plusPresent)
                 Conjugaison.SelectionColor = Color.Red
             End If
             i += 1
@@ -58,12 +57,12 @@ Public Class VerbeIrregulier
     Private Sub preterit_Click(sender As Object, e As System.EventArgs) Handles preterit.Click
         Dim Longueur As Integer
         Dim i, j As Integer
-        Dim s1 As String
-        s1 = ""
+        Dim verbeEntier As String
+        verbeEntier = ""
         For i = 0 To 5
-            s1 = s1 & pronom(i) & preteritS & vbCrLf
+            verbeEntier = verbeEntier & pronom(i) & preteritS & vbCrLf
         Next
-        Conjugaison.Text = s1
+        Conjugaison.Text = verbeEntier
         Longueur = preteritS.Length
         For j = 0 To 5
             ' i is 6 when the For loop ends, so the first search starts at position 7, before any
@@ -78,33 +77,33 @@ Public Class VerbeIrregulier
     Private Sub PresentContinu_Click(sender As Object, e As System.EventArgs) Handles PresentContinu.Click
         Dim aux(5) As String
         Dim i As Integer
-        Dim longueur, START As Integer
-        Dim s1 As String
+        Dim longueur, indice As Integer
+        Dim verbeEntier As String
         ' The spaces after "is" belong to the searched string, so the blue colouring covers them
         ' too.
         aux = {"am ", "are ", "is    ", "are ", "are ", "are "}
-        s1 = ""
+        verbeEntier = ""
         For i = 0 To 5
-            s1 = s1 & pronom(i) & aux(i) & participe1.Text & vbCrLf
+            verbeEntier = verbeEntier & pronom(i) & aux(i) & participe1.Text & vbCrLf
         Next
-        Conjugaison.Text = s1
-        START = 1
+        Conjugaison.Text = verbeEntier
+        indice = 1
         For i = 0 To 5
             ' Each search starts just past the previous match, so repeated auxiliaries such as
             ' "are " are found one per line, in order.
-            START = InStr(START + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
             longueur = aux(i).Length
-            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
         Next
-        START = 1
-        While START <> 0
-            START = InStr(START + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
-            If START = 0 Then Exit While
-            ' START is the 1-based position of the LF, so START - (4 + plus) is the first letter
+        indice = 1
+        While indice <> 0
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
+            If indice = 0 Then Exit While
+            ' indice is the 1-based position of the LF, so indice - (4 + plus) is the first letter
             ' of "ing", or of the doubled letter (the y of "lying") when plus is 1. With "sitting"
-            ' and START = 50, this gives Select(45, 4), which colours "ting".
-            Conjugaison.Select(START - (4 + plus), 3 + plus)
+            ' and indice = 50, this gives Select(45, 4), which colours "ting".
+            Conjugaison.Select(indice - (4 + plus), 3 + plus)
             Conjugaison.SelectionColor = Color.Blue
         End While
     End Sub
@@ -112,26 +111,26 @@ Public Class VerbeIrregulier
     Private Sub PreteritContinu_Click(sender As Object, e As System.EventArgs) Handles PreteritContinu.Click
         Dim aux(5) As String
         Dim i As Integer
-        Dim longueur, START As Integer
-        Dim s1 As String
+        Dim longueur, indice As Integer
+        Dim verbeEntier As String
         aux = {"was  ", "were ", "was  ", "were ", "were ", "were "}
-        s1 = ""
+        verbeEntier = ""
         For i = 0 To 5
-            s1 = s1 & pronom(i) & aux(i) & participe1.Text & vbCrLf
+            verbeEntier = verbeEntier & pronom(i) & aux(i) & participe1.Text & vbCrLf
         Next
-        Conjugaison.Text = s1
-        START = 1
+        Conjugaison.Text = verbeEntier
+        indice = 1
         For i = 0 To 5
-            START = InStr(START + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
             longueur = aux(i).Length
-            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
         Next
-        START = 1
-        While START <> 0
-            START = InStr(START + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
-            If START = 0 Then Exit While
-            Conjugaison.Select(START - (4 + plus), 3 + plus)
+        indice = 1
+        While indice <> 0
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
+            If indice = 0 Then Exit While
+            Conjugaison.Select(indice - (4 + plus), 3 + plus)
             Conjugaison.SelectionColor = Color.Blue
         End While
     End Sub
@@ -139,28 +138,28 @@ Public Class VerbeIrregulier
     Private Sub presentPerfect_Click(sender As Object, e As System.EventArgs) Handles presentPerfect.Click
         Dim aux(5) As String
         Dim i As Integer
-        Dim longueur, START As Integer
-        Dim s1 As String
+        Dim longueur, indice As Integer
+        Dim verbeEntier As String
         aux = {"have ", "have ", "has   ", "have ", "have ", "have "}
-        s1 = ""
+        verbeEntier = ""
         For i = 0 To 5
-            s1 = s1 & pronom(i) & aux(i) & participe2.Text & vbCrLf
+            verbeEntier = verbeEntier & pronom(i) & aux(i) & participe2.Text & vbCrLf
         Next
-        Conjugaison.Text = s1
-        START = 1
+        Conjugaison.Text = verbeEntier
+        indice = 1
         For i = 0 To 5
-            START = InStr(START + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
             longueur = aux(i).Length
-            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
         Next
-        START = 1
+        indice = 1
         For i = 0 To 5
             ' The participle search restarts from the top, after the auxiliary pass. Each match
             ' starts past the previous one.
-            START = InStr(START + 1, Conjugaison.Text, participe2.Text, vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, participe2.Text, vbBinaryCompare)
             longueur = participe2.Text.Length
-            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Purple
         Next
 
@@ -169,28 +168,28 @@ Public Class VerbeIrregulier
     Private Sub PresentPerfectContinu_Click(sender As Object, e As System.EventArgs) Handles PresentPerfectContinu.Click
         Dim aux(5) As String
         Dim i As Integer
-        Dim longueur, START As Integer
-        Dim s1 As String
+        Dim longueur, indice As Integer
+        Dim verbeEntier As String
         aux = {"have ", "have ", "has   ", "have ", "have ", "have "}
-        s1 = ""
+        verbeEntier = ""
         For i = 0 To 5
-            s1 = s1 & pronom(i) & aux(i) & "been " & participe1.Text & vbCrLf
+            verbeEntier = verbeEntier & pronom(i) & aux(i) & "been " & participe1.Text & vbCrLf
         Next
-        Conjugaison.Text = s1
-        START = 1
+        Conjugaison.Text = verbeEntier
+        indice = 1
         For i = 0 To 5
-            START = InStr(START + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
             longueur = aux(i).Length
-            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
         Next
-        START = 1
-        While START <> 0
-            START = InStr(START + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
-            If START = 0 Then Exit While
+        indice = 1
+        While indice <> 0
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
+            If indice = 0 Then Exit While
             ' This colours the same ending width as in PresentContinu_Click and depends on plus
             ' from VerbeIrregulier_Load.
-            Conjugaison.Select(START - (4 + plus), 3 + plus)
+            Conjugaison.Select(indice - (4 + plus), 3 + plus)
             Conjugaison.SelectionColor = Color.Blue
         End While
     End Sub
@@ -253,26 +252,26 @@ Public Class VerbeIrregulier
     Private Sub pluperfect_Click(sender As Object, e As System.EventArgs) Handles pluperfect.Click
         Dim aux(5) As String
         Dim i As Integer
-        Dim longueur, START As Integer
-        Dim s1 As String
+        Dim longueur, indice As Integer
+        Dim verbeEntier As String
         aux = {"had ", "had ", "had ", "had ", "had ", "had "}
-        s1 = ""
+        verbeEntier = ""
         For i = 0 To 5
-            s1 = s1 & pronom(i) & aux(i) & participe2.Text & vbCrLf
+            verbeEntier = verbeEntier & pronom(i) & aux(i) & participe2.Text & vbCrLf
         Next
-        Conjugaison.Text = s1
-        START = 1
+        Conjugaison.Text = verbeEntier
+        indice = 1
         For i = 0 To 5
-            START = InStr(START + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
             longueur = aux(i).Length
-            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
         Next
-        START = 1
+        indice = 1
         For i = 0 To 5
-            START = InStr(START + 1, Conjugaison.Text, participe2.Text, vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, participe2.Text, vbBinaryCompare)
             longueur = participe2.Text.Length
-            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Purple
         Next
     End Sub
@@ -280,26 +279,26 @@ Public Class VerbeIrregulier
     Private Sub PluperfectContinu_Click(sender As Object, e As System.EventArgs) Handles PluperfectContinu.Click
         Dim aux(5) As String
         Dim i As Integer
-        Dim longueur, START As Integer
-        Dim s1 As String
+        Dim longueur, indice As Integer
+        Dim verbeEntier As String
         aux = {"had ", "had ", "had ", "had ", "had ", "had "}
-        s1 = ""
+        verbeEntier = ""
         For i = 0 To 5
-            s1 = s1 & pronom(i) & aux(i) & "been " & participe1.Text & vbCrLf
+            verbeEntier = verbeEntier & pronom(i) & aux(i) & "been " & participe1.Text & vbCrLf
         Next
-        Conjugaison.Text = s1
-        START = 1
+        Conjugaison.Text = verbeEntier
+        indice = 1
         For i = 0 To 5
-            START = InStr(START + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
             longueur = aux(i).Length
-            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
         Next
-        START = 1
-        While START <> 0
-            START = InStr(START + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
-            If START = 0 Then Exit While
-            Conjugaison.Select(START - (4 + plus), 3 + plus)
+        indice = 1
+        While indice <> 0
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
+            If indice = 0 Then Exit While
+            Conjugaison.Select(indice - (4 + plus), 3 + plus)
             Conjugaison.SelectionColor = Color.Blue
         End While
     End Sub
@@ -307,19 +306,19 @@ Public Class VerbeIrregulier
     Private Sub futur_Click(sender As Object, e As System.EventArgs) Handles futur.Click
         Dim aux(5) As String
         Dim i As Integer
-        Dim longueur, START As Integer
-        Dim s1 As String
+        Dim longueur, indice As Integer
+        Dim verbeEntier As String
         aux = {"will ", "will ", "will ", "will ", "will ", "will "}
-        s1 = ""
+        verbeEntier = ""
         For i = 0 To 5
-            s1 = s1 & pronom(i) & aux(i) & infinitif.Text & vbCrLf
+            verbeEntier = verbeEntier & pronom(i) & aux(i) & infinitif.Text & vbCrLf
         Next
-        Conjugaison.Text = s1
-        START = 1
+        Conjugaison.Text = verbeEntier
+        indice = 1
         For i = 0 To 5
-            START = InStr(START + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
             longueur = aux(i).Length
-            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
         Next
     End Sub
@@ -327,26 +326,26 @@ Public Class VerbeIrregulier
     Private Sub FuturContinu_Click(sender As Object, e As System.EventArgs) Handles FuturContinu.Click
         Dim aux(5) As String
         Dim i As Integer
-        Dim longueur, START As Integer
-        Dim s1 As String
+        Dim longueur, indice As Integer
+        Dim verbeEntier As String
         aux = {"will ", "will ", "will ", "will ", "will ", "will "}
-        s1 = ""
+        verbeEntier = ""
         For i = 0 To 5
-            s1 = s1 & pronom(i) & aux(i) & "be " & participe1.Text & vbCrLf
+            verbeEntier = verbeEntier & pronom(i) & aux(i) & "be " & participe1.Text & vbCrLf
         Next
-        Conjugaison.Text = s1
-        START = 1
+        Conjugaison.Text = verbeEntier
+        indice = 1
         For i = 0 To 5
-            START = InStr(START + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
             longueur = aux(i).Length
-            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
         Next
-        START = 1
-        While START <> 0
-            START = InStr(START + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
-            If START = 0 Then Exit While
-            Conjugaison.Select(START - (4 + plus), 3 + plus)
+        indice = 1
+        While indice <> 0
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
+            If indice = 0 Then Exit While
+            Conjugaison.Select(indice - (4 + plus), 3 + plus)
             Conjugaison.SelectionColor = Color.Blue
         End While
 
@@ -355,26 +354,26 @@ Public Class VerbeIrregulier
     Private Sub futurAnterieur_Click(sender As Object, e As System.EventArgs) Handles futurAnterieur.Click
         Dim aux(5) As String
         Dim i As Integer
-        Dim longueur, START As Integer
-        Dim s1 As String
+        Dim longueur, indice As Integer
+        Dim verbeEntier As String
         aux = {"will ", "will ", "will ", "will ", "will ", "will "}
-        s1 = ""
+        verbeEntier = ""
         For i = 0 To 5
-            s1 = s1 & pronom(i) & aux(i) & "have " & participe2.Text & vbCrLf
+            verbeEntier = verbeEntier & pronom(i) & aux(i) & "have " & participe2.Text & vbCrLf
         Next
-        Conjugaison.Text = s1
-        START = 1
+        Conjugaison.Text = verbeEntier
+        indice = 1
         For i = 0 To 5
-            START = InStr(START + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
             longueur = aux(i).Length
-            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
         Next
-        START = 1
+        indice = 1
         For i = 0 To 5
-            START = InStr(START + 1, Conjugaison.Text, participe2.Text, vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, participe2.Text, vbBinaryCompare)
             longueur = participe2.Text.Length
-            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
         Next
 
@@ -384,26 +383,26 @@ Public Class VerbeIrregulier
     Private Sub FuturAnterieurContinu_Click(sender As Object, e As System.EventArgs) Handles FuturAnterieurContinu.Click
         Dim aux(5) As String
         Dim i As Integer
-        Dim longueur, START As Integer
-        Dim s1 As String
+        Dim longueur, indice As Integer
+        Dim verbeEntier As String
         aux = {"will ", "will ", "will ", "will ", "will ", "will "}
-        s1 = ""
+        verbeEntier = ""
         For i = 0 To 5
-            s1 = s1 & pronom(i) & aux(i) & "have been " & participe1.Text & vbCrLf
+            verbeEntier = verbeEntier & pronom(i) & aux(i) & "have been " & participe1.Text & vbCrLf
         Next
-        Conjugaison.Text = s1
-        START = 1
+        Conjugaison.Text = verbeEntier
+        indice = 1
         For i = 0 To 5
-            START = InStr(START + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, aux(i), vbBinaryCompare)
             longueur = aux(i).Length
-            Conjugaison.Select(START - 1, longueur)
+            Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
         Next
-        START = 1
-        While START <> 0
-            START = InStr(START + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
-            If START = 0 Then Exit While
-            Conjugaison.Select(START - (4 + plus), 3 + plus)
+        indice = 1
+        While indice <> 0
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
+            If indice = 0 Then Exit While
+            Conjugaison.Select(indice - (4 + plus), 3 + plus)
             Conjugaison.SelectionColor = Color.Blue
         End While
     End Sub
