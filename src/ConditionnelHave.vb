@@ -53,7 +53,7 @@ Public Class ConditionnelHave
         ' InStr returns 0 after the last line feed, which ends the loop.
         While indice <> 0
             indice = InStr(indice + 1, Conjugaison.Text, vbLf)
-            If (indice = 0) Then Exit While
+            If indice = 0 Then Exit While
             ' indice is the 1-based position of the line feed, so 3 characters from indice - 4 are
             ' the "ing" ending of participe1 just before it.
             Conjugaison.Select(indice - 4, 3)
@@ -111,7 +111,7 @@ Public Class ConditionnelHave
         indice = 1
         While indice <> 0
             indice = InStr(indice + 1, Conjugaison.Text, vbLf)
-            If (indice = 0) Then Exit While
+            If indice = 0 Then Exit While
             Conjugaison.Select(indice - 4, 3)
             Conjugaison.SelectionColor = Color.Blue
         End While

@@ -26,7 +26,7 @@ Public Class VerbeBe
             ' Select(18, 3) colours it. Each search starts just past the previous match, so the
             ' six auxiliaries are found one line at a time, in order. Every entry must occur after
             ' the previous one, or InStr returns 0.
-            indice = (InStr(indice + 1, Conjugaison.Text, auxiliaire(j)))
+            indice = InStr(indice + 1, Conjugaison.Text, auxiliaire(j))
             longueur = auxiliaire(j).Length
             Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Red
@@ -46,7 +46,7 @@ Public Class VerbeBe
         Dim indice, longueur As Integer
         indice = 1
         For j As Integer = 0 To 5
-            indice = (InStr(indice + 1, Conjugaison.Text, auxiliaire(j)))
+            indice = InStr(indice + 1, Conjugaison.Text, auxiliaire(j))
             longueur = auxiliaire(j).Length
             Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
@@ -58,13 +58,13 @@ Public Class VerbeBe
         indice = 1
         While indice <> 0
             ''On cherche le retour à la ligne dans la chaine, c'est un return
-            indice = (InStr(indice + 1, Conjugaison.Text, vbLf))
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf)
             ' Every line, the last one included, ends with vbCrLf, so six endings are coloured
             ' before InStr returns 0 and the loop stops.
             If indice = 0 Then Exit While
             ''on cherche l'infinitif sauprimant du retour à la ligne
             ''l'infinitif est un mot qui se termine par le retour à la ligne
-            Conjugaison.Select((indice) - (4 + plus), (3 + plus))
+            Conjugaison.Select(indice - (4 + plus), 3 + plus)
             Conjugaison.SelectionColor = Color.Blue
         End While
 
@@ -85,7 +85,7 @@ Public Class VerbeBe
         Dim indice, longueur As Integer
         indice = 1
         For j As Integer = 0 To 5
-            indice = (InStr(indice + 1, Conjugaison.Text, auxiliaire(j)))
+            indice = InStr(indice + 1, Conjugaison.Text, auxiliaire(j))
             longueur = auxiliaire(j).Length
             Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Red
@@ -107,7 +107,7 @@ Public Class VerbeBe
         Dim indice, longueur As Integer
         indice = 1
         For j As Integer = 0 To 5
-            indice = (InStr(indice + 1, Conjugaison.Text, auxiliaire(j)))
+            indice = InStr(indice + 1, Conjugaison.Text, auxiliaire(j))
             longueur = auxiliaire(j).Length
             Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
@@ -116,12 +116,12 @@ Public Class VerbeBe
         indice = 1
         While indice <> 0
             ''On cherche le retour à la ligne dans la chaine, c'est un return
-            indice = (InStr(indice + 1, Conjugaison.Text, vbLf))
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf)
             If indice = 0 Then Exit While
 
             ''on cherche l'infinitif sauprimant du retour à la ligne
             ''l'infinitif est un mot qui se termine par le retour à la ligne
-            Conjugaison.Select((indice) - (4 + plus), (3 + plus))
+            Conjugaison.Select(indice - (4 + plus), 3 + plus)
             Conjugaison.SelectionColor = Color.Blue
         End While
     End Sub
@@ -139,7 +139,7 @@ Public Class VerbeBe
         Dim indice, longueur As Integer
         indice = 1
         For j As Integer = 0 To 5
-            indice = (InStr(indice + 1, Conjugaison.Text, auxiliaire(j)))
+            indice = InStr(indice + 1, Conjugaison.Text, auxiliaire(j))
             longueur = auxiliaire(j).Length
             Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
@@ -150,7 +150,7 @@ Public Class VerbeBe
         indice = 1
         For j As Integer = 0 To 5
 
-            indice = (InStr(indice + 1, Conjugaison.Text, participe2.Text))
+            indice = InStr(indice + 1, Conjugaison.Text, participe2.Text)
             longueur = participe2.Text.Length
             Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Purple
@@ -170,7 +170,7 @@ Public Class VerbeBe
         Dim indice, longueur As Integer
         indice = 1
         For j As Integer = 0 To 5
-            indice = (InStr(indice + 1, Conjugaison.Text, auxiliaire(j)))
+            indice = InStr(indice + 1, Conjugaison.Text, auxiliaire(j))
             longueur = auxiliaire(j).Length
             Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
@@ -178,9 +178,9 @@ Public Class VerbeBe
         Next
         indice = 1
         While indice <> 0
-            indice = (InStr(indice + 1, Conjugaison.Text, vbLf))
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf)
             If indice = 0 Then Exit While
-            Conjugaison.Select((indice) - (4 + plus), (3 + plus))
+            Conjugaison.Select(indice - (4 + plus), 3 + plus)
             Conjugaison.SelectionColor = Color.Blue
 
         End While
@@ -230,7 +230,7 @@ Public Class VerbeBe
         Dim indice, longueur As Integer
         indice = 1
         For j As Integer = 0 To 5
-            indice = (InStr(indice + 1, Conjugaison.Text, auxiliaire(j)))
+            indice = InStr(indice + 1, Conjugaison.Text, auxiliaire(j))
             longueur = auxiliaire(j).Length
             Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
@@ -239,7 +239,7 @@ Public Class VerbeBe
 
         indice = 1
         For j As Integer = 0 To 5
-            indice = (InStr(indice + 1, Conjugaison.Text, participe2.Text))
+            indice = InStr(indice + 1, Conjugaison.Text, participe2.Text)
             longueur = participe2.Text.Length
             Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Purple
@@ -259,7 +259,7 @@ Public Class VerbeBe
         Dim indice, longueur As Integer
         indice = 1
         For j As Integer = 0 To 5
-            indice = (InStr(indice + 1, Conjugaison.Text, auxiliaire(j)))
+            indice = InStr(indice + 1, Conjugaison.Text, auxiliaire(j))
             longueur = auxiliaire(j).Length
             Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
@@ -267,9 +267,9 @@ Public Class VerbeBe
         Next
         indice = 1
         While indice <> 0
-            indice = (InStr(indice + 1, Conjugaison.Text, vbLf))
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf)
             If indice = 0 Then Exit While
-            Conjugaison.Select((indice) - (4 + plus), (3 + plus))
+            Conjugaison.Select(indice - (4 + plus), 3 + plus)
             Conjugaison.SelectionColor = Color.Blue
 
         End While
@@ -287,7 +287,7 @@ Public Class VerbeBe
         Dim indice, longueur As Integer
         indice = 1
         For j As Integer = 0 To 5
-            indice = (InStr(indice + 1, Conjugaison.Text, auxiliaire(j)))
+            indice = InStr(indice + 1, Conjugaison.Text, auxiliaire(j))
             longueur = auxiliaire(j).Length
             Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
@@ -306,7 +306,7 @@ Public Class VerbeBe
         Dim indice, longueur As Integer
         indice = 1
         For j As Integer = 0 To 5
-            indice = (InStr(indice + 1, Conjugaison.Text, auxiliaire(j)))
+            indice = InStr(indice + 1, Conjugaison.Text, auxiliaire(j))
             longueur = auxiliaire(j).Length
             Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
@@ -314,9 +314,9 @@ Public Class VerbeBe
         ' The continuous forms end in participe1, so only these tenses get the ending coloured.
         indice = 1
         While indice <> 0
-            indice = (InStr(indice + 1, Conjugaison.Text, vbLf))
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf)
             If indice = 0 Then Exit While
-            Conjugaison.Select((indice) - (4 + plus), (3 + plus))
+            Conjugaison.Select(indice - (4 + plus), 3 + plus)
             Conjugaison.SelectionColor = Color.Blue
         End While
     End Sub
@@ -333,7 +333,7 @@ Public Class VerbeBe
         Dim indice, longueur As Integer
         indice = 1
         For j As Integer = 0 To 5
-            indice = (InStr(indice + 1, Conjugaison.Text, auxiliaire(j)))
+            indice = InStr(indice + 1, Conjugaison.Text, auxiliaire(j))
             longueur = auxiliaire(j).Length
             Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
@@ -341,7 +341,7 @@ Public Class VerbeBe
         Next
         indice = 1
         For j As Integer = 0 To 5
-            indice = (InStr(indice + 1, Conjugaison.Text, participe2.Text))
+            indice = InStr(indice + 1, Conjugaison.Text, participe2.Text)
             longueur = participe2.Text.Length
             Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
@@ -361,7 +361,7 @@ Public Class VerbeBe
         Dim indice, longueur As Integer
         indice = 1
         For j As Integer = 0 To 5
-            indice = (InStr(indice + 1, Conjugaison.Text, auxiliaire(j)))
+            indice = InStr(indice + 1, Conjugaison.Text, auxiliaire(j))
             longueur = auxiliaire(j).Length
             Conjugaison.Select(indice - 1, longueur)
             Conjugaison.SelectionColor = Color.Blue
@@ -369,9 +369,9 @@ Public Class VerbeBe
         Next
         indice = 1
         While indice <> 0
-            indice = (InStr(indice + 1, Conjugaison.Text, vbLf))
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf)
             If indice = 0 Then Exit While
-            Conjugaison.Select((indice) - (4 + plus), (3 + plus))
+            Conjugaison.Select(indice - (4 + plus), 3 + plus)
             Conjugaison.SelectionColor = Color.Blue
         End While
     End Sub
