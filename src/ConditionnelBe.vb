@@ -69,7 +69,7 @@ Public Class ConditionnelBe
             ' indice is the one-based position of each line feed. The three characters just before
             ' it, the ending of participe1, get highlighted. The loop stops when InStr returns 0
             ' after the last line.
-            indice = InStr(indice + 1, Me.Conjugaison.Text, Chr(10))
+            indice = InStr(indice + 1, Me.Conjugaison.Text, vbLf)
             If indice <> 0 Then
                 Me.Conjugaison.Select(indice - 4, 3)
                 Me.Conjugaison.SelectionColor = Color.Blue
@@ -136,7 +136,7 @@ Public Class ConditionnelBe
         Loop Until p > 5
         indice = 1
         Do Until indice = 0
-            indice = InStr(indice + 1, Me.Conjugaison.Text, Chr(10))
+            indice = InStr(indice + 1, Me.Conjugaison.Text, vbLf)
             If indice <> 0 Then
                 Me.Conjugaison.Select(indice - 4, 3)
                 Me.Conjugaison.SelectionColor = Color.Blue

@@ -57,7 +57,7 @@ Public Class ConditionnelReguliers
         Next
         indice = 1
         Do While fin > 0
-            indice = InStr(indice + 1, Me.Conjugaison.Text, Chr(10))
+            indice = InStr(indice + 1, Me.Conjugaison.Text, vbLf)
             If indice = 0 Then Exit Do
             Me.Conjugaison.Select(indice - (fin + 1), fin)
             Me.Conjugaison.SelectionColor = Color.Blue

@@ -70,9 +70,9 @@ Public Class VerbeHave
         ' after the sixth one, which ends the loop.
         indice = 1
         Do While indice <> 0
-            indice = InStr(indice + 1, Conjugaison.Text, Chr(10))
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf)
             If indice = 0 Then Exit Do
-            ' RichTextBox keeps only the Chr(10) of each vbCrLf, so the 3 + plus characters just
+            ' RichTextBox keeps only the vbLf of each vbCrLf, so the 3 + plus characters just
             ' before it are the end of the participle; with plus = 0 and "having" that is "ing".
             ' Select is 0-based and InStr 1-based, hence 4 + plus back from the line feed.
             Conjugaison.Select(indice - (4 + plus), 3 + plus)
@@ -125,7 +125,7 @@ Public Class VerbeHave
         Next
         indice = 1
         Do While indice <> 0
-            indice = InStr(indice + 1, Conjugaison.Text, Chr(10))
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf)
             If indice = 0 Then Exit Do
             Conjugaison.Select(indice - (4 + plus), 3 + plus)
             Conjugaison.SelectionColor = Color.Blue
@@ -181,7 +181,7 @@ Public Class VerbeHave
         Next
         indice = 1
         Do While indice <> 0
-            indice = InStr(indice + 1, Conjugaison.Text, Chr(10))
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf)
             If indice = 0 Then Exit Do
             Conjugaison.Select(indice - (4 + plus), 3 + plus)
             Conjugaison.SelectionColor = Color.Blue
@@ -229,7 +229,7 @@ Public Class VerbeHave
         indice = 1
 
         Do While indice <> 0
-            indice = InStr(indice + 1, Conjugaison.Text, Chr(10))
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf)
             If indice = 0 Then Exit Do
             ' These fixed offsets ignore plus. The last three letters of each line are the
             ' participle "had", which turns purple.
@@ -258,7 +258,7 @@ Public Class VerbeHave
         Next
         indice = 1
         Do While indice <> 0
-            indice = InStr(indice + 1, Conjugaison.Text, Chr(10))
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf)
             If indice = 0 Then Exit Do
             Conjugaison.Select(indice - (4 + plus), 3 + plus)
             Conjugaison.SelectionColor = Color.Blue
@@ -304,7 +304,7 @@ Public Class VerbeHave
         Next
         indice = 1
         Do While indice <> 0
-            indice = InStr(indice + 1, Conjugaison.Text, Chr(10))
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf)
             If indice = 0 Then Exit Do
             Conjugaison.Select(indice - (4 + plus), 3 + plus)
             Conjugaison.SelectionColor = Color.Blue
@@ -358,7 +358,7 @@ Public Class VerbeHave
         Next
         indice = 1
         Do While indice <> 0
-            indice = InStr(indice + 1, Conjugaison.Text, Chr(10))
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf)
             If indice = 0 Then Exit Do
             Conjugaison.Select(indice - (4 + plus), 3 + plus)
             Conjugaison.SelectionColor = Color.Blue

@@ -73,7 +73,7 @@ Public Class VerbeRegulier
         ' in the present.
         Do While indice <> 0
             ' t sert à compter le nombre de fois qu'on doit encadrer les mots / dans la syllabe phonétique
-            indice = InStr(indice + 1, Conjugaison.Text, Chr(10), vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
             If indice = 0 Then Exit Do
             If t = 3 Then
                 ' A RichTextBox keeps each line break as a single LF. InStr gives its 1-based
@@ -104,7 +104,7 @@ Public Class VerbeRegulier
         ' Colour the last plus1 characters of every line, the past participle ending.
         indice = 1
         Do While indice <> 0
-            indice = InStr(indice + 1, Conjugaison.Text, Chr(10), vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
             If indice = 0 Then Exit Do
             Conjugaison.Select(indice - (plus1 + 1), plus1)
             Conjugaison.SelectionColor = Color.Red
@@ -147,7 +147,7 @@ Public Class VerbeRegulier
         'encadrer le participe présent dans la syllabe phonétique
         indice = 1
         Do While indice <> 0
-            indice = InStr(indice + 1, Conjugaison.Text, Chr(10), vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
             If indice = 0 Then Exit Do
             Conjugaison.Select(indice - (plus2 + 1), plus2)
             Conjugaison.SelectionColor = Color.Blue
@@ -186,7 +186,7 @@ Public Class VerbeRegulier
         'encadrer le participe présent dans la syllabe phonétique
         indice = 1
         Do While indice <> 0
-            indice = InStr(indice + 1, Conjugaison.Text, Chr(10), vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
             If indice = 0 Then Exit Do
             Conjugaison.Select(indice - (plus2 + 1), plus2)
             Conjugaison.SelectionColor = Color.Blue
@@ -222,7 +222,7 @@ Public Class VerbeRegulier
         'encadrer le participe passé dans la syllabe phonétique
         indice = 1
         Do While indice <> 0
-            indice = InStr(indice + 1, Conjugaison.Text, Chr(10), vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
             If indice = 0 Then Exit Do
             Conjugaison.Select(indice - (plus1 + 1), plus1)
             Conjugaison.SelectionColor = Color.Blue
@@ -256,7 +256,7 @@ Public Class VerbeRegulier
 
         indice = 1
         Do While indice <> 0
-            indice = InStr(indice + 1, Conjugaison.Text, Chr(10), vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
             If indice = 0 Then Exit Do
             Conjugaison.Select(indice - (plus2 + 1), plus2)
             Conjugaison.SelectionColor = Color.Blue
@@ -396,7 +396,7 @@ Public Class VerbeRegulier
 
         indice = 1
         Do While indice <> 0
-            indice = InStr(indice + 1, Conjugaison.Text, Chr(10), vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
             If indice = 0 Then Exit Do
             Conjugaison.Select(indice - (plus1 + 1), plus1)
             Conjugaison.SelectionColor = Color.Blue
@@ -428,7 +428,7 @@ Public Class VerbeRegulier
 
         indice = 1
         Do While indice <> 0
-            indice = InStr(indice + 1, Conjugaison.Text, Chr(10), vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
             If indice = 0 Then Exit Do
             Conjugaison.Select(indice - (plus2 + 1), plus2)
             Conjugaison.SelectionColor = Color.Blue
@@ -487,7 +487,7 @@ Public Class VerbeRegulier
 
         indice = 1
         Do While indice <> 0
-            indice = InStr(indice + 1, Conjugaison.Text, Chr(10), vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
             If indice = 0 Then Exit Do
             Conjugaison.Select(indice - (plus2 + 1), plus2)
             Conjugaison.SelectionColor = Color.Blue
@@ -519,7 +519,7 @@ Public Class VerbeRegulier
 
         indice = 1
         Do While indice <> 0
-            indice = InStr(indice + 1, Conjugaison.Text, Chr(10), vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
             If indice = 0 Then Exit Do
             Conjugaison.Select(indice - (plus1 + 1), plus1)
             Conjugaison.SelectionColor = Color.Blue
@@ -552,7 +552,7 @@ Public Class VerbeRegulier
 
         indice = 1
         Do While indice <> 0
-            indice = InStr(indice + 1, Conjugaison.Text, Chr(10), vbBinaryCompare)
+            indice = InStr(indice + 1, Conjugaison.Text, vbLf, vbBinaryCompare)
             If indice = 0 Then Exit Do
             Conjugaison.Select(indice - (plus2 + 1), plus2)
             Conjugaison.SelectionColor = Color.Blue
